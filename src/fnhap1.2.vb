@@ -142,4 +142,85 @@ Partial Public Class fnhap1
             End If
         End If
     End Sub
+
+    Private Sub Bthem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bthem.Click
+        dv.Text = ""
+        Tid.Text = ""
+        For i = 1 To _struongp1
+            Me.Controls("textbox" & i.ToString).Text = ""
+        Next
+        bgmoi = True
+        dv.Focus()
+    End Sub
+
+    Private Sub Bghi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bghi.Click
+        Dim cmd As OleDbCommand
+        Dim sql As String
+        Dim gt As String = ""
+        Dim moi As Boolean = bgmoi Or Tid.Text = ""
+
+        If dv.Text = "" Then
+            MsgBox("Chưa nhập mã đơn vị, không ghi!")
+            Exit Sub
+        End If
+
+        ' msql keeps the select of nhap_Load, which Naplai runs again.
+        If moi Then
+            sql = "insert into " & _bang & " (dv"
+            gt = ") values (?"
+            For i = 1 To _struongp1
+                sql = sql & ",d" & i.ToString
+                gt = gt & ",?"
+            Next
+            sql = sql & gt & ")"
+        Else
+            sql = "update " & _bang & " set dv=?"
+            For i = 1 To _struongp1
+                sql = sql & ",d" & i.ToString & "=?"
+            Next
+            sql = sql & " where id=?"
+        End If
+
+        con.Open()
+        cmd = New OleDbCommand(sql, con)
+        cmd.Parameters.AddWithValue("dv", dv.Text)
+        ' An empty box is saved as NULL.
+        For i = 1 To _struongp1
+            If Me.Controls("textbox" & i.ToString).Text = "" Then
+                cmd.Parameters.AddWithValue("d" & i.ToString, DBNull.Value)
+            Else
+                cmd.Parameters.AddWithValue("d" & i.ToString, Me.Controls("textbox" & i.ToString).Text)
+            End If
+        Next
+        If Not moi Then cmd.Parameters.AddWithValue("id", Tid.Text)
+        cmd.ExecuteNonQuery()
+        Naplai()
+        con.Close()
+
+        ' A new row has the highest id, so it comes last.
+        If moi Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        bgmoi = False
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Bxoa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bxoa.Click
+        Dim cmd As OleDbCommand
+
+        con.Open()
+        cmd = New OleDbCommand("delete from " & _bang & " where id=?", con)
+        cmd.Parameters.AddWithValue("id", Tid.Text)
+        cmd.ExecuteNonQuery()
+        Naplai()
+        con.Close()
+
+        If CurrentRow > ds.Tables(_bang).Rows.Count - 1 Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Naplai()
+        Dim da As New OleDbDataAdapter(msql, con)
+        ds.Tables(_bang).Clear()
+        da.Fill(ds, _bang)
+        da.Dispose()
+    End Sub
 End Class
