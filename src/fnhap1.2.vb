@@ -217,10 +217,58 @@ Partial Public Class fnhap1
         ShowData(CurrentRow)
     End Sub
 
+    ' The grid is bound again after the fill: it does not follow a table that is cleared and filled.
     Private Sub Naplai()
         Dim da As New OleDbDataAdapter(msql, con)
+        dluoi.DataSource = Nothing
         ds.Tables(_bang).Clear()
         da.Fill(ds, _bang)
         da.Dispose()
+        dluoi.DataSource = ds.Tables(_bang)
+    End Sub
+
+    Private Sub Bshowdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bshowdata.Click
+        dluoi.DataSource = ds.Tables(_bang)
+        thung.Visible = True
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' An empty unit code shows all rows again.
+        If ldv.Text = "" Then
+            ds.Tables(_bang).DefaultView.RowFilter = ""
+        Else
+            ds.Tables(_bang).DefaultView.RowFilter = "dv = '" & ldv.Text.Replace("'", "''") & "'"
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim da As New OleDbDataAdapter(msql, con)
+        Dim cb As New OleDbCommandBuilder(da)
+
+        dluoi.EndEdit()
+        Me.BindingContext(ds.Tables(_bang)).EndCurrentEdit()
+        con.Open()
+        da.Update(ds.Tables(_bang))
+        Naplai()
+        con.Close()
+        da.Dispose()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim chon(dluoi.SelectedRows.Count - 1) As DataGridViewRow
+
+        ' The cell being edited is left first, so that its text is not written to another row.
+        dluoi.SelectedRows.CopyTo(chon, 0)
+        dluoi.CurrentCell = Nothing
+        For Each r As DataGridViewRow In chon
+            If Not r.IsNewRow Then CType(r.DataBoundItem, DataRowView).Delete()
+        Next
+        Button2_Click(sender, e)
+    End Sub
+
+    Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
+        thung.Visible = False
+        If CurrentRow > ds.Tables(_bang).Rows.Count - 1 Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ShowData(CurrentRow)
     End Sub
 End Class

@@ -42,8 +42,21 @@ Namespace Global.System.Data.OleDb
             Return inner.Fill(ds, bang)
         End Function
 
+        Public Function Update(ByVal bang As DataTable) As Integer
+            Return inner.Update(bang)
+        End Function
+
         Public Sub Dispose() Implements IDisposable.Dispose
             inner.Dispose()
+        End Sub
+    End Class
+
+    ' Makes the insert, update and delete commands of an adapter from its select.
+    Public Class OleDbCommandBuilder
+        Private inner As Mono.Data.Sqlite.SqliteCommandBuilder
+
+        Public Sub New(ByVal da As OleDbDataAdapter)
+            inner = New Mono.Data.Sqlite.SqliteCommandBuilder(da.inner)
         End Sub
     End Class
 
