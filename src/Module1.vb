@@ -11,6 +11,11 @@ Module Module1
         _fdata = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & args(0)
         _bang = args(1)
         _struongp1 = CInt(args(2))
-        Application.Run(New fnhap1)
+        ' fnhap1 holds 103 fields, fnhap2 more.
+        If _struongp1 > 103 Then
+            Application.Run(New fnhap2)
+        Else
+            Application.Run(New fnhap1)
+        End If
     End Sub
 End Module

@@ -233,12 +233,14 @@ Partial Public Class fnhap1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' An empty unit code shows all rows again.
+        ' An empty unit code shows all rows again. The grid is bound again, as in Naplai.
+        dluoi.DataSource = Nothing
         If ldv.Text = "" Then
             ds.Tables(_bang).DefaultView.RowFilter = ""
         Else
             ds.Tables(_bang).DefaultView.RowFilter = "dv = '" & ldv.Text.Replace("'", "''") & "'"
         End If
+        dluoi.DataSource = ds.Tables(_bang)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -457,6 +457,13 @@ Partial Public Class fnhap2
     Friend WithEvents bthungt As System.Windows.Forms.Button
     Friend WithEvents dluoi As System.Windows.Forms.DataGridView
 
+    Dim ds As New DataSet
+    Dim CurrentRow As Integer
+    Dim msql As String
+    Dim bgmoi As Boolean = False
+    '----------------------------------------
+    Dim con As New OleDb.OleDbConnection
+
     Public Sub New()
         InitializeComponent()
     End Sub

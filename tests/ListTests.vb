@@ -21,9 +21,9 @@ Public Class ListTests
     Sub Filter_shows_the_rows_of_one_unit_and_an_empty_code_all()
         Using f = Mo(Of fnhap1)(TaoTep(Dong), "hd1", 5)
             f.Bshowdata.PerformClick()
-            f.ldv.Text = "01"
+            f.ldv.Text = "02"
             f.Button1.PerformClick()
-            Assert.Equal("01 01", Luoi(f))
+            Assert.Equal("02", Luoi(f))
             f.ldv.Text = ""
             f.Button1.PerformClick()
             Assert.Equal("01 02 01", Luoi(f))
