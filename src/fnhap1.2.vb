@@ -55,6 +55,8 @@ Partial Public Class fnhap1
 
     End Sub
     Private Sub ShowData(ByVal vitri As Integer)
+        ' The row shown is a saved one, which Ghi updates, even after Thêm.
+        bgmoi = False
         ' An empty table clears the fields instead of indexing row 0.
         If ds.Tables(_bang).Rows.Count > 0 Then
 
@@ -271,6 +273,8 @@ Partial Public Class fnhap1
     Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
         thung.Visible = False
         If CurrentRow > ds.Tables(_bang).Rows.Count - 1 Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ' A table that was empty (CurrentRow -1) may have rows added in the list.
+        If CurrentRow < 0 Then CurrentRow = 0
         ShowData(CurrentRow)
     End Sub
 End Class

@@ -45,6 +45,8 @@ Partial Public Class fnhap2
 
     End Sub
     Private Sub ShowData(ByVal vitri As Integer)
+        ' The row shown is a saved one, which Ghi updates, even after Thêm.
+        bgmoi = False
         If ds.Tables(_bang).Rows.Count > 0 Then
 
             Try
@@ -245,6 +247,8 @@ Partial Public Class fnhap2
     Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
         thung.Visible = False
         If CurrentRow > ds.Tables(_bang).Rows.Count - 1 Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ' A table that was empty (CurrentRow -1) may have rows added in the list.
+        If CurrentRow < 0 Then CurrentRow = 0
         ShowData(CurrentRow)
     End Sub
 End Class

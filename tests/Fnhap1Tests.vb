@@ -56,6 +56,8 @@ Public Class Fnhap1Tests
     Sub Editing_and_saving_updates_the_shown_row()
         Dim tep = TaoTep(Dong)
         Using f = Mo(Of fnhap1)(tep, "hd1", 5)
+            ' A row reached by browsing after Thêm is a saved one.
+            f.Bthem.PerformClick()
             f.Forward.PerformClick()
             f.dv.Text = "22"
             f.TextBox3.Text = "33"

@@ -34,6 +34,10 @@ Public Class Fnhap2Tests
             Assert.Equal(7L, Sql(tep, "select d104 from td2 where id=3"))
             f.Bxoa.PerformClick()
             Assert.Equal("02", f.dv.Text)
+            ' After Thêm, a row reached by browsing is saved in its place.
+            f.Bthem.PerformClick()
+            f.First.PerformClick()
+            f.Bghi.PerformClick()
             Assert.Equal(2L, Sql(tep, "select count(*) from td2"))
             Assert.Equal({"Chưa nhập mã đơn vị, không ghi!"}, Hopthoai(Sub()
                                                                           f.Bthem.PerformClick()
