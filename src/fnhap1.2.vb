@@ -201,7 +201,6 @@ Partial Public Class fnhap1
 
         ' A new row has the highest id, so it comes last.
         If moi Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
-        bgmoi = False
         ShowData(CurrentRow)
     End Sub
 

@@ -176,7 +176,6 @@ Partial Public Class fnhap2
         con.Close()
 
         If moi Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
-        bgmoi = False
         ShowData(CurrentRow)
     End Sub
 
