@@ -6,7 +6,7 @@ Partial Public Class fnhap1
     Private Sub nhap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim c As Control
-        Dim da As New OleDbDataAdapter
+        Dim da As OleDbDataAdapter
 
         ' The caption comes from the first two characters of _bang; any other prefix leaves the
         ' designer caption unchanged.

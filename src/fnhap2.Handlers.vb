@@ -6,7 +6,7 @@ Partial Public Class fnhap2
     Private Sub nhap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim c As Control
-        Dim da As New OleDbDataAdapter
+        Dim da As OleDbDataAdapter
 
         If Mid(_bang, 1, 2) = "hd" Then Me.Text = "Thống kê cấp huyện"
         If Mid(_bang, 1, 2) = "td" Then Me.Text = "Thống kê cấp tỉnh"

@@ -30,10 +30,6 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Friend inner As Mono.Data.Sqlite.SqliteDataAdapter
 
-        Public Sub New()
-            inner = New Mono.Data.Sqlite.SqliteDataAdapter
-        End Sub
-
         Public Sub New(ByVal sql As String, ByVal con As OleDbConnection)
             inner = New Mono.Data.Sqlite.SqliteDataAdapter(sql, con.inner)
         End Sub
