@@ -65,36 +65,13 @@ Partial Public Class fnhap1
     Friend WithEvents bthungt As System.Windows.Forms.Button
     Friend WithEvents dluoi As System.Windows.Forms.DataGridView
 
-    ''' <summary>
-    ''' This is created once per form instance, as a field initializer. VB runs field initializers
-    ''' before the rest of the constructor body, so the DataSet already exists when
-    ''' InitializeComponent runs. It starts with no tables until something fills it.
-    ''' </summary>
     Dim ds As New DataSet
-    ''' <summary>
-    ''' This defaults to 0, which as a zero-based index names the first row. Nothing here ties it to
-    ''' a row count. When a table has no rows, 0 is not a valid index.
-    ''' </summary>
     Dim CurrentRow As Integer
-    ''' <summary>
-    ''' This starts as Nothing, not as an empty string. VB string concatenation and comparison with
-    ''' = treat Nothing as empty, but calling a String method on it throws.
-    ''' </summary>
     Dim msql As String
-    ''' <summary>
-    ''' The explicit False is the same as the Boolean default, so dropping the initializer would not
-    ''' change the starting state.
-    ''' </summary>
     Dim bgmoi As Boolean = False
     '----------------------------------------
     Dim con As New OleDb.OleDbConnection
 
-    ''' <summary>
-    ''' The DesignerGenerated attribute makes the compiler warn when a constructor of this class
-    ''' does not call InitializeComponent. Code that touches a control must come after that call.
-    ''' Before it, every control field declared above is Nothing, and using one throws a
-    ''' NullReferenceException.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
