@@ -135,7 +135,7 @@ Partial Public Class fnhap1
 
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         'Phim xoá lùi - cho phép
-        If Not e.KeyChar = ChrW(8) Then
+        If Not e.KeyChar = ControlChars.Back Then
             ' Backspace is let through. Char.IsNumber also accepts Unicode numeric characters
             ' beyond 0 to 9.
             If Char.IsNumber(e.KeyChar) Then

@@ -115,7 +115,7 @@ Partial Public Class fnhap2
 
     Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         'Phim xoá lùi - cho phép
-        If Not e.KeyChar = ChrW(8) Then
+        If Not e.KeyChar = ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Then
             Else
                 e.Handled = True
